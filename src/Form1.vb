@@ -86,9 +86,9 @@ Public Class Form1
 
     Private Sub Button_Input_GetFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Input_GetFiles.Click
         Dim i As Integer
-        OpenFileDialog1.ShowDialog()
-        ' FileName is empty when nothing was picked. FileNames is zero-based, hence i - 1.
-        If OpenFileDialog1.FileName <> "" Then
+        ' Only an OK answer adds files; a cancelled dialog keeps the last pick's FileName. FileNames
+        ' is zero-based, hence i - 1.
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             For i = 1 To OpenFileDialog1.FileNames.Length
                 ListBox_InputFiles.Items.Add(OpenFileDialog1.FileNames(i - 1))
             Next
@@ -113,14 +113,18 @@ Public Class Form1
     End Sub
 
     Private Sub Button_Input_GetFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Input_GetFolder.Click
-        FolderBrowserDialog1.ShowDialog()
+        ' Adds the chosen folder's files of the kinds that Get Files offers, without subfolders.
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            For Each Pattern As String In New String() {"*.wav", "*.mp3", "*.ogg", "*.mpc"}
+                ListBox_InputFiles.Items.AddRange(IO.Directory.GetFiles(FolderBrowserDialog1.SelectedPath, Pattern))
+            Next
+        End If
         CheckForStartBtn()
     End Sub
 
     Private Sub Button_Output_GetFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Output_GetFolder.Click
-        FolderBrowserDialog1.ShowDialog()
-        ' An empty path leaves the current output folder text as it is.
-        If FolderBrowserDialog1.SelectedPath <> "" Then TextBox_OutputFolder.Text = FolderBrowserDialog1.SelectedPath
+        ' A cancelled dialog or an empty path leaves the current output folder text as it is.
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK AndAlso FolderBrowserDialog1.SelectedPath <> "" Then TextBox_OutputFolder.Text = FolderBrowserDialog1.SelectedPath
         CheckForStartBtn()
     End Sub
 
@@ -207,17 +211,17 @@ Public Class Form1
             FilePathOnly = ""
             ' The path is split by hand. "C:\a\b.c.mp3" gives FilePathOnly "C:\a\", FileNameOnly
             ' "b.c" and FileExt "mp3". Only the last dot separates the extension.
-            FileSplit = Split(ListBox_InputFiles.Items.Item(i), "\")
+            FileSplit = Split(ListBox_InputFiles.Items.Item(i), IO.Path.DirectorySeparatorChar)
             NameSplit = Split(FileSplit(FileSplit.Length - 1), ".")
             FileExt = NameSplit(NameSplit.Length - 1)
             ReDim Preserve NameSplit(NameSplit.Length - 2)
             FileNameOnly = Join(NameSplit, ".")
             For ii = 0 To FileSplit.Length - 2
-                FilePathOnly = FilePathOnly + FileSplit(ii) + "\"
+                FilePathOnly = FilePathOnly + FileSplit(ii) + IO.Path.DirectorySeparatorChar
             Next ii
             Label_Info_Now_FromFile.Text = FilePathOnly + FileNameOnly + "." + FileExt
             ' This label uses GetExtention, which returns "." for the WAV target.
-            Label_Info_Now_ToFile.Text = TextBox_OutputFolder.Text + "\" + FileNameOnly + GetExtention()
+            Label_Info_Now_ToFile.Text = TextBox_OutputFolder.Text + IO.Path.DirectorySeparatorChar + FileNameOnly + GetExtention()
 
             'convert source to WAV
             Label_Info_Now_Explain.Text = "Converting File to PCM-WAV ..."
@@ -249,15 +253,15 @@ Public Class Form1
                     ' CMD_Line ends in a space, so the quoted input path stays a separate
                     ' argument. Quotes are stripped from the output folder so it can be wrapped in
                     ' quotes here.
-                    Shell(Application.StartupPath + "\LameTools\lame.exe -quiet " + CMD_Line + """" + FilePathOnly + FileNameOnly + ".wav"" """ + Replace(TextBox_OutputFolder.Text, """", "") + "\" + FileNameOnly + ".mp3""", vbHide, True, -1)
+                    Shell(Application.StartupPath + "\LameTools\lame.exe -quiet " + CMD_Line + """" + FilePathOnly + FileNameOnly + ".wav"" """ + Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".mp3""", vbHide, True, -1)
                 Case 1 'Oggenc
                     Label_Info_Now_Explain.Text = "Converting File to Vorbis-OGG ..."
                     Panel_Info_Now.Update()
-                    Shell(Application.StartupPath + "\OggTools\oggenc.exe --quiet " + CMD_Line + """" + FilePathOnly + FileNameOnly + ".wav"" -o """ + Replace(TextBox_OutputFolder.Text, """", "") + "\" + FileNameOnly + ".ogg""", vbHide, True, -1)
+                    Shell(Application.StartupPath + "\OggTools\oggenc.exe --quiet " + CMD_Line + """" + FilePathOnly + FileNameOnly + ".wav"" -o """ + Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".ogg""", vbHide, True, -1)
                 Case 2 'MPC
                     Label_Info_Now_Explain.Text = "Converting File to MusePack-MPC ..."
                     Panel_Info_Now.Update()
-                    Shell(Application.StartupPath + "\MpcTools\mppenc.exe --silent " + CMD_Line + """" + FilePathOnly + FileNameOnly + ".wav"" """ + Replace(TextBox_OutputFolder.Text, """", "") + "\" + FileNameOnly + ".mpc""", vbHide, True, -1)
+                    Shell(Application.StartupPath + "\MpcTools\mppenc.exe --silent " + CMD_Line + """" + FilePathOnly + FileNameOnly + ".wav"" """ + Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".mpc""", vbHide, True, -1)
             End Select
 
             'tmp-wav löschen
