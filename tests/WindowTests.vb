@@ -58,24 +58,22 @@ Public Class WindowTests
         Dim Dialog As OpenFileDialog = Ctl(Of OpenFileDialog)("OpenFileDialog1")
         Dialog.InitialDirectory = Folder
         Dialog.FileName = """a.wav"" ""b.mp3"""
-        ClickAndAnswer("Button_Input_GetFiles", True)
-        Dim Picked() As String = {Path.Combine(Folder, "a.wav"), Path.Combine(Folder, "b.mp3")}
-        Assert.Equal(Picked, InputFiles())
-
-        ClickAndAnswer("Button_Input_GetFiles", False)
-        Assert.Equal(Picked, InputFiles())
+        PickedThenCancelled("Button_Input_GetFiles", {Path.Combine(Folder, "a.wav"), Path.Combine(Folder, "b.mp3")})
     End Sub
 
     <Fact>
     Sub InputGetFolderAddsItsSoundFiles_CancelAddsNothing()
         Dim Folder As String = NewFolder("a.wav", "b.mp3", "c.txt")
         Ctl(Of FolderBrowserDialog)("FolderBrowserDialog1").SelectedPath = Folder
-        ClickAndAnswer("Button_Input_GetFolder", True)
-        Dim Sounds() As String = {Path.Combine(Folder, "a.wav"), Path.Combine(Folder, "b.mp3")}
-        Assert.Equal(Sounds, InputFiles())
+        PickedThenCancelled("Button_Input_GetFolder", {Path.Combine(Folder, "a.wav"), Path.Combine(Folder, "b.mp3")})
+    End Sub
 
-        ClickAndAnswer("Button_Input_GetFolder", False)
-        Assert.Equal(Sounds, InputFiles())
+    ''' <summary>Answers the button's dialog with OK, then with Cancel: the list holds the expected files after both.</summary>
+    Private Sub PickedThenCancelled(ByVal ButtonName As String, ByVal Expected() As String)
+        ClickAndAnswer(ButtonName, True)
+        Assert.Equal(Expected, InputFiles())
+        ClickAndAnswer(ButtonName, False)
+        Assert.Equal(Expected, InputFiles())
     End Sub
 
     <Fact>
