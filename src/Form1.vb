@@ -115,8 +115,11 @@ Public Class Form1
     Private Sub Button_Input_GetFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Input_GetFolder.Click
         ' Adds the chosen folder's files of the kinds that Get Files offers, without subfolders.
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
-            For Each Pattern As String In New String() {"*.wav", "*.mp3", "*.ogg", "*.mpc"}
-                ListBox_InputFiles.Items.AddRange(IO.Directory.GetFiles(FolderBrowserDialog1.SelectedPath, Pattern))
+            For Each Pattern As String In New String() {".wav", ".mp3", ".ogg", ".mpc"}
+                ' The extension matches in any case, as it does on Windows.
+                For Each Found As String In IO.Directory.GetFiles(FolderBrowserDialog1.SelectedPath)
+                    If LCase(IO.Path.GetExtension(Found)) = Pattern Then ListBox_InputFiles.Items.Add(Found)
+                Next
             Next
         End If
         CheckForStartBtn()
@@ -170,7 +173,7 @@ Public Class Form1
     Private Sub Button_StartEncode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_StartEncode.Click
         Dim i As Integer, ii As Integer
         Dim FileSplit() As String, NameSplit() As String, FileNameOnly As String, FilePathOnly As String, FileExt As String
-        Dim WaveConverted As Boolean
+        Dim WaveConverted As Boolean, WavFile As String
 
         'Anzeigefeld einblenden + Cleanup
         Panel_Info.Visible = True
@@ -220,28 +223,28 @@ Public Class Form1
                 FilePathOnly = FilePathOnly + FileSplit(ii) + IO.Path.DirectorySeparatorChar
             Next ii
             Label_Info_Now_FromFile.Text = FilePathOnly + FileNameOnly + "." + FileExt
-            ' This label uses GetExtention, which returns "." for the WAV target.
             Label_Info_Now_ToFile.Text = TextBox_OutputFolder.Text + IO.Path.DirectorySeparatorChar + FileNameOnly + GetExtention()
 
             'convert source to WAV
             Label_Info_Now_Explain.Text = "Converting File to PCM-WAV ..."
             Panel_Info_Now.Update()
-            ' The extension match is case-sensitive, and only lowercase mp3, ogg and mpc are
-            ' decoded. A .wav input is handed to the encoder as it is, and WaveConverted stays
-            ' False so the source is never deleted.
-            If FileExt = "mp3" Then
+            ' The extension matches in any case. mp3, ogg and mpc are decoded to a .wav beside the
+            ' source. A .wav input is handed to the encoder as it is, and WaveConverted stays False
+            ' so the source is never deleted.
+            WavFile = FilePathOnly + FileNameOnly + If(LCase(FileExt) = "wav", "." + FileExt, ".wav")
+            If LCase(FileExt) = "mp3" Then
                 ' Shell waits with no timeout (True, -1), so this handler blocks the UI thread
                 ' until the tool exits. Only the explicit Update calls repaint the progress
                 ' labels.
-                Shell(Application.StartupPath + "\LameTools\lame.exe -quiet --decode """ + FilePathOnly + FileNameOnly + ".mp3"" """ + FilePathOnly + FileNameOnly + ".wav""", vbHide, True, -1)
-                ' Index 3 is "wav (Raw PCM)". For that target the decoded .wav beside the source
-                ' is the result, so it is not flagged for deletion.
+                Shell(Application.StartupPath + "\LameTools\lame.exe -quiet --decode """ + FilePathOnly + FileNameOnly + "." + FileExt + """ """ + FilePathOnly + FileNameOnly + ".wav""", vbHide, True, -1)
+                ' Index 3 is "wav (Raw PCM)". For that target the decoded .wav is flagged for
+                ' deletion only once it is copied into the output folder.
                 If ComboBox_OP_Format.SelectedIndex <> 3 Then WaveConverted = True
-            ElseIf FileExt = "ogg" Then
-                Shell(Application.StartupPath + "\OggTools\oggdec.exe -quiet """ + FilePathOnly + FileNameOnly + ".ogg"" -o """ + FilePathOnly + FileNameOnly + ".wav""", vbHide, True, -1)
+            ElseIf LCase(FileExt) = "ogg" Then
+                Shell(Application.StartupPath + "\OggTools\oggdec.exe -quiet """ + FilePathOnly + FileNameOnly + "." + FileExt + """ -o """ + FilePathOnly + FileNameOnly + ".wav""", vbHide, True, -1)
                 If ComboBox_OP_Format.SelectedIndex <> 3 Then WaveConverted = True
-            ElseIf FileExt = "mpc" Then
-                Shell(Application.StartupPath + "\MpcTools\mppdec.exe --silent --wav """ + FilePathOnly + FileNameOnly + ".mpc"" """ + FilePathOnly + FileNameOnly + ".wav""", vbHide, True, -1)
+            ElseIf LCase(FileExt) = "mpc" Then
+                Shell(Application.StartupPath + "\MpcTools\mppdec.exe --silent --wav """ + FilePathOnly + FileNameOnly + "." + FileExt + """ """ + FilePathOnly + FileNameOnly + ".wav""", vbHide, True, -1)
                 If ComboBox_OP_Format.SelectedIndex <> 3 Then WaveConverted = True
             End If
 
@@ -253,15 +256,22 @@ Public Class Form1
                     ' CMD_Line ends in a space, so the quoted input path stays a separate
                     ' argument. Quotes are stripped from the output folder so it can be wrapped in
                     ' quotes here.
-                    Shell(Application.StartupPath + "\LameTools\lame.exe -quiet " + CMD_Line + """" + FilePathOnly + FileNameOnly + ".wav"" """ + Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".mp3""", vbHide, True, -1)
+                    Shell(Application.StartupPath + "\LameTools\lame.exe -quiet " + CMD_Line + """" + WavFile + """ """ + Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".mp3""", vbHide, True, -1)
                 Case 1 'Oggenc
                     Label_Info_Now_Explain.Text = "Converting File to Vorbis-OGG ..."
                     Panel_Info_Now.Update()
-                    Shell(Application.StartupPath + "\OggTools\oggenc.exe --quiet " + CMD_Line + """" + FilePathOnly + FileNameOnly + ".wav"" -o """ + Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".ogg""", vbHide, True, -1)
+                    Shell(Application.StartupPath + "\OggTools\oggenc.exe --quiet " + CMD_Line + """" + WavFile + """ -o """ + Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".ogg""", vbHide, True, -1)
                 Case 2 'MPC
                     Label_Info_Now_Explain.Text = "Converting File to MusePack-MPC ..."
                     Panel_Info_Now.Update()
-                    Shell(Application.StartupPath + "\MpcTools\mppenc.exe --silent " + CMD_Line + """" + FilePathOnly + FileNameOnly + ".wav"" """ + Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".mpc""", vbHide, True, -1)
+                    Shell(Application.StartupPath + "\MpcTools\mppenc.exe --silent " + CMD_Line + """" + WavFile + """ """ + Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".mpc""", vbHide, True, -1)
+                Case 3 'WAV
+                    ' The .wav is copied into the output folder unless it stands there already; a
+                    ' decoded one is then deleted beside the source like any temporary file.
+                    If IO.File.Exists(WavFile) AndAlso StrComp(IO.Path.GetFullPath(WavFile), IO.Path.GetFullPath(Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".wav"), CompareMethod.Text) <> 0 Then
+                        IO.File.Copy(WavFile, Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".wav", True)
+                        WaveConverted = LCase(FileExt) <> "wav"
+                    End If
             End Select
 
             'tmp-wav löschen
@@ -305,6 +315,8 @@ Public Class Form1
                 Return ".ogg"
             Case 2 'MPC
                 Return ".mpc"
+            Case 3 'WAV
+                Return ".wav"
             Case Else 'Nichts
                 Return "."
         End Select

@@ -34,10 +34,10 @@ Public Class EncodeTests
 
     ''' <summary>A source in the given format, made from a written WAV by Debian's own encoder.</summary>
     Private Shared Function MakeSource(ByVal Folder As String, ByVal Name As String) As String
-        Dim Wav As String = Path.Combine(Folder, Path.GetFileNameWithoutExtension(Name) + ".wav")
         Dim Target As String = Path.Combine(Folder, Name)
+        Dim Wav As String = If(LCase(Path.GetExtension(Name)) = ".wav", Target, Path.ChangeExtension(Target, ".wav"))
         WriteWav(Wav)
-        Select Case Path.GetExtension(Name)
+        Select Case LCase(Path.GetExtension(Name))
             Case ".mp3" : Run("lame", $"--quiet ""{Wav}"" ""{Target}""")
             Case ".ogg" : Run("oggenc", $"--quiet ""{Wav}"" -o ""{Target}""")
             Case ".mpc" : Run("mpcenc", $"--silent ""{Wav}"" ""{Target}""")
@@ -65,17 +65,17 @@ Public Class EncodeTests
     End Function
 
     <Fact>
-    Sub Mp3FromWavAndOgg_TakesItsOptions_ThenBackToConfigMode()
+    Sub Mp3FromUpperCaseWavAndOgg_TakesItsOptions_ThenBackToConfigMode()
         Dim Sources As String = NewFolder()
-        Dim Wav As String = MakeSource(Sources, "tone.one.wav")
-        Dim Ogg As String = MakeSource(Sources, "two.ogg")
+        Dim Wav As String = MakeSource(Sources, "tone.one.WAV")
+        Dim Ogg As String = MakeSource(Sources, "TWO.OGG")
         Dim Output As String = Encode(0, Sub()
                                              Ctl(Of ComboBox)("ComboBox_MP3_Mode").SelectedIndex = 0
                                              Ctl(Of ComboBox)("ComboBox_MP3_Bitrate").Text = "128"
                                              Ctl(Of CheckBox)("CheckBox_MP3_DownmixMono").Checked = True
                                          End Sub, Wav, Ogg)
 
-        For Each Name As String In {"tone.one.mp3", "two.mp3"}
+        For Each Name As String In {"tone.one.mp3", "TWO.mp3"}
             Dim Mp3() As Byte = File.ReadAllBytes(Path.Combine(Output, Name))
             Dim Frame As Integer = Array.FindIndex(Mp3, Function(b) b = &HFF)
             Assert.Equal(&HE0, Mp3(Frame + 1) And &HE0)
@@ -83,7 +83,7 @@ Public Class EncodeTests
             Assert.Equal(3, Mp3(Frame + 3) >> 6) ' channel mode 3: mono
         Next
         Assert.True(File.Exists(Wav))
-        Assert.False(File.Exists(Path.Combine(Sources, "two.wav")))
+        Assert.False(File.Exists(Path.Combine(Sources, "TWO.wav")))
 
         Assert.True(Ctl(Of Panel)("Panel_Output_Options").Visible)
         Assert.False(Ctl(Of Panel)("Panel_Info").Visible)
@@ -115,12 +115,22 @@ Public Class EncodeTests
     End Sub
 
     <Fact>
-    Sub WavFromMpcIsKeptBesideTheSource()
-        Dim Mpc As String = MakeSource(NewFolder(), "tone.mpc")
-        Encode(3, Sub() Return, Mpc)
+    Sub WavFromMpcAndWavGoesToTheOutputFolder_OrStaysWhenThatIsTheSourceFolder()
+        Dim Sources As String = NewFolder()
+        Dim Wav As String = MakeSource(Sources, "rec.wav")
+        Dim Output As String = Encode(3, Sub() Return, MakeSource(Sources, "tone.mpc"), Wav)
 
-        Dim Wav() As Byte = File.ReadAllBytes(Path.ChangeExtension(Mpc, ".wav"))
-        Assert.Equal("RIFF", Text.Encoding.ASCII.GetString(Wav, 0, 4))
-        Assert.Equal("WAVE", Text.Encoding.ASCII.GetString(Wav, 8, 4))
+        For Each Name As String In {"tone.wav", "rec.wav"}
+            Dim Bytes() As Byte = File.ReadAllBytes(Path.Combine(Output, Name))
+            Assert.Equal("RIFF", Text.Encoding.ASCII.GetString(Bytes, 0, 4))
+            Assert.Equal("WAVE", Text.Encoding.ASCII.GetString(Bytes, 8, 4))
+        Next
+        Assert.False(File.Exists(Path.Combine(Sources, "tone.wav")))
+        Assert.True(File.Exists(Wav))
+
+        Ctl(Of TextBox)("TextBox_OutputFolder").Text = Sources
+        Ctl(Of Button)("Button_StartEncode").PerformClick()
+        Assert.True(File.Exists(Path.Combine(Sources, "tone.wav")))
+        Assert.True(File.Exists(Wav))
     End Sub
 End Class

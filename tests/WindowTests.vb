@@ -63,9 +63,9 @@ Public Class WindowTests
 
     <Fact>
     Sub InputGetFolderAddsItsSoundFiles_CancelAddsNothing()
-        Dim Folder As String = NewFolder("a.wav", "b.mp3", "c.txt")
+        Dim Folder As String = NewFolder("a.wav", "b.mp3", "c.txt", "D.OGG")
         Ctl(Of FolderBrowserDialog)("FolderBrowserDialog1").SelectedPath = Folder
-        PickedThenCancelled("Button_Input_GetFolder", {Path.Combine(Folder, "a.wav"), Path.Combine(Folder, "b.mp3")})
+        PickedThenCancelled("Button_Input_GetFolder", {Path.Combine(Folder, "a.wav"), Path.Combine(Folder, "b.mp3"), Path.Combine(Folder, "D.OGG")})
     End Sub
 
     ''' <summary>Answers the button's dialog with OK, then with Cancel: the list holds the expected files after both.</summary>
