@@ -115,9 +115,10 @@ Public Class Form1
     Private Sub Button_Input_GetFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Input_GetFolder.Click
         ' Adds the chosen folder's files of the kinds that Get Files offers, without subfolders.
         If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            Dim Files() As String = IO.Directory.GetFiles(FolderBrowserDialog1.SelectedPath)
             For Each Pattern As String In New String() {".wav", ".mp3", ".ogg", ".mpc"}
                 ' The extension matches in any case, as it does on Windows.
-                For Each Found As String In IO.Directory.GetFiles(FolderBrowserDialog1.SelectedPath)
+                For Each Found As String In Files
                     If LCase(IO.Path.GetExtension(Found)) = Pattern Then ListBox_InputFiles.Items.Add(Found)
                 Next
             Next
@@ -268,8 +269,9 @@ Public Class Form1
                 Case 3 'WAV
                     ' The .wav is copied into the output folder unless it stands there already; a
                     ' decoded one is then deleted beside the source like any temporary file.
-                    If IO.File.Exists(WavFile) AndAlso StrComp(IO.Path.GetFullPath(WavFile), IO.Path.GetFullPath(Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".wav"), CompareMethod.Text) <> 0 Then
-                        IO.File.Copy(WavFile, Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".wav", True)
+                    Dim OutputWav As String = Replace(TextBox_OutputFolder.Text, """", "") + IO.Path.DirectorySeparatorChar + FileNameOnly + ".wav"
+                    If IO.File.Exists(WavFile) AndAlso StrComp(IO.Path.GetFullPath(WavFile), IO.Path.GetFullPath(OutputWav), CompareMethod.Text) <> 0 Then
+                        IO.File.Copy(WavFile, OutputWav, True)
                         WaveConverted = LCase(FileExt) <> "wav"
                     End If
             End Select
